@@ -69,7 +69,7 @@ Public Class frmAddHotword
     If Len(word) = 0 Or Len(location) = 0 Then
       MsgBox("Please fill all the fields.", MsgBoxStyle.OkOnly, "PELTEFEN HotWords")
     Else
-      If (thereAreHotwords() And hotWordExist(hotwords, location)) Then
+      If (thereAreHotwords() And hotWordExist(hotwords, word)) Then
         MsgBox("The Hotword " & word & " already exist.")
       Else
         ' The dialog closes only after storing and refreshing, so a rejected entry keeps the

@@ -123,4 +123,17 @@ Public Class HotwordTests
     updateData()
     Assert.Equal("http://localhost/news", hotwords("news"))
   End Sub
+
+  <Fact>
+  Public Sub AStoredHotwordIsRefusedButAStoredTargetIsNot()
+    Add("news", "http://localhost/news")
+    Dim form As frmAddHotword = ShowDialog()
+    form.txtURLHotword.Text = "news"
+    form.txtURL.Text = "http://localhost/other"
+    Assert.NotNull(Click(form, form.tabURL, form.cmdAddURL))
+    Assert.False(form.IsDisposed)
+    form.Close()
+    Assert.True(Add("headlines", "http://localhost/news").IsDisposed)
+    Assert.Equal({"news" & vbTab & "http://localhost/news", "headlines" & vbTab & "http://localhost/news"}, IO.File.ReadAllLines(dataFile))
+  End Sub
 End Class
