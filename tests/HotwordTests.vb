@@ -43,12 +43,11 @@ Public Class HotwordTests
     Return title
   End Function
 
-  Private Function Add(ByVal word As String, ByVal location As String) As frmAddHotword
-    Dim form As frmAddHotword = ShowDialog()
+  ''' <summary>Adds through the URL tab of the given dialog; returns the message box's title, as Click.</summary>
+  Private Function Add(ByVal form As frmAddHotword, ByVal word As String, ByVal location As String) As String
     form.txtURLHotword.Text = word
     form.txtURL.Text = location
-    Click(form, form.tabURL, form.cmdAddURL)
-    Return form
+    Return Click(form, form.tabURL, form.cmdAddURL)
   End Function
 
   <Fact>
@@ -65,7 +64,9 @@ Public Class HotwordTests
     Assert.Null(Click(form, form.tabFolder, form.cmdAddFolder))
     Assert.True(form.IsDisposed)
 
-    Assert.True(Add("news", "http://localhost/news").IsDisposed)
+    form = ShowDialog()
+    Assert.Null(Add(form, "news", "http://localhost/news"))
+    Assert.True(form.IsDisposed)
 
     Assert.Equal({"notes" & vbTab & "/tmp/notes.txt", "music" & vbTab & "/tmp/music", "news" & vbTab & "http://localhost/news"}, IO.File.ReadAllLines(dataFile))
     Assert.Equal("/tmp/notes.txt", hotwords("notes"))
@@ -118,7 +119,7 @@ Public Class HotwordTests
 
   <Fact>
   Public Sub AStoredHotwordIsHeldAgainAfterANewStart()
-    Add("news", "http://localhost/news")
+    Add(ShowDialog(), "news", "http://localhost/news")
     hotwords.Clear()
     updateData()
     Assert.Equal("http://localhost/news", hotwords("news"))
@@ -126,14 +127,14 @@ Public Class HotwordTests
 
   <Fact>
   Public Sub AStoredHotwordIsRefusedButAStoredTargetIsNot()
-    Add("news", "http://localhost/news")
+    Add(ShowDialog(), "news", "http://localhost/news")
     Dim form As frmAddHotword = ShowDialog()
-    form.txtURLHotword.Text = "news"
-    form.txtURL.Text = "http://localhost/other"
-    Assert.NotNull(Click(form, form.tabURL, form.cmdAddURL))
+    Assert.NotNull(Add(form, "news", "http://localhost/other"))
     Assert.False(form.IsDisposed)
     form.Close()
-    Assert.True(Add("headlines", "http://localhost/news").IsDisposed)
+    form = ShowDialog()
+    Assert.Null(Add(form, "headlines", "http://localhost/news"))
+    Assert.True(form.IsDisposed)
     Assert.Equal({"news" & vbTab & "http://localhost/news", "headlines" & vbTab & "http://localhost/news"}, IO.File.ReadAllLines(dataFile))
   End Sub
 End Class
