@@ -38,7 +38,7 @@ Public Class frmAddHotword
   ''' same filter.
   ''' </summary>
   Private Sub txtFileHotword_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFileHotword.KeyPress
-    Dim KeyAscii As Byte
+    Dim KeyAscii As Integer
     KeyAscii = Asc(e.KeyChar)
     If (KeyAscii < 65 Or KeyAscii > 90) And (KeyAscii < 97 Or KeyAscii > 122) And KeyAscii <> 8 Then
       e.KeyChar = Chr(0)
@@ -46,7 +46,7 @@ Public Class frmAddHotword
   End Sub
 
   Private Sub txtFolderHotword_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFolderHotword.KeyPress
-    Dim KeyAscii As Byte
+    Dim KeyAscii As Integer
     KeyAscii = Asc(e.KeyChar)
     If (KeyAscii < 65 Or KeyAscii > 90) And (KeyAscii < 97 Or KeyAscii > 122) And KeyAscii <> 8 Then
       e.KeyChar = Chr(0)
@@ -54,7 +54,7 @@ Public Class frmAddHotword
   End Sub
 
   Private Sub txtURLHotword_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtURLHotword.KeyPress
-    Dim KeyAscii As Byte
+    Dim KeyAscii As Integer
     KeyAscii = Asc(e.KeyChar)
     If (KeyAscii < 65 Or KeyAscii > 90) And (KeyAscii < 97 Or KeyAscii > 122) And KeyAscii <> 8 Then
       e.KeyChar = Chr(0)
